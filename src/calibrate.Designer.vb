@@ -28,7 +28,7 @@ Partial Class calibrate
         Me.Button1 = New System.Windows.Forms.Button()
         Me.GroupBox2 = New System.Windows.Forms.GroupBox()
         Me.GroupBox3 = New System.Windows.Forms.GroupBox()
-        Me.cmInc1 = New System.Windows.Forms.Button()
+        Me.cmdInc1 = New System.Windows.Forms.Button()
         Me.cmdDec1 = New System.Windows.Forms.Button()
         Me.cmdInc2 = New System.Windows.Forms.Button()
         Me.cmdDec2 = New System.Windows.Forms.Button()
@@ -70,7 +70,7 @@ Partial Class calibrate
         'GroupBox2
         '
         Me.GroupBox2.Controls.Add(Me.cmdDec1)
-        Me.GroupBox2.Controls.Add(Me.cmInc1)
+        Me.GroupBox2.Controls.Add(Me.cmdInc1)
         Me.GroupBox2.Location = New System.Drawing.Point(12, 172)
         Me.GroupBox2.Name = "GroupBox2"
         Me.GroupBox2.Size = New System.Drawing.Size(300, 108)
@@ -89,15 +89,15 @@ Partial Class calibrate
         Me.GroupBox3.TabStop = False
         Me.GroupBox3.Text = "Calibrate Current Source Ch 9-16"
         '
-        'cmInc1
+        'cmdInc1
         '
-        Me.cmInc1.Font = New System.Drawing.Font("Microsoft YaHei UI", 21.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.cmInc1.Location = New System.Drawing.Point(52, 29)
-        Me.cmInc1.Name = "cmInc1"
-        Me.cmInc1.Size = New System.Drawing.Size(61, 54)
-        Me.cmInc1.TabIndex = 0
-        Me.cmInc1.Text = "+"
-        Me.cmInc1.UseVisualStyleBackColor = True
+        Me.cmdInc1.Font = New System.Drawing.Font("Microsoft YaHei UI", 21.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cmdInc1.Location = New System.Drawing.Point(52, 29)
+        Me.cmdInc1.Name = "cmdInc1"
+        Me.cmdInc1.Size = New System.Drawing.Size(61, 54)
+        Me.cmdInc1.TabIndex = 0
+        Me.cmdInc1.Text = "+"
+        Me.cmdInc1.UseVisualStyleBackColor = True
         '
         'cmdDec1
         '
@@ -155,7 +155,7 @@ Partial Class calibrate
     Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
     Friend WithEvents cmdDec1 As System.Windows.Forms.Button
-    Friend WithEvents cmInc1 As System.Windows.Forms.Button
+    Friend WithEvents cmdInc1 As System.Windows.Forms.Button
     Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
     Friend WithEvents cmdDec2 As System.Windows.Forms.Button
     Friend WithEvents cmdInc2 As System.Windows.Forms.Button

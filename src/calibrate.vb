@@ -4,7 +4,7 @@
 ''' </summary>
 Public Class calibrate
 
-    Private Sub cmInc1_Click(sender As Object, e As EventArgs) Handles cmInc1.Click
+    Private Sub cmdInc1_Click(sender As Object, e As EventArgs) Handles cmdInc1.Click
         main.cm.Write("!A+" + vbCr)
     End Sub
 

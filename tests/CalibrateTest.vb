@@ -17,7 +17,7 @@ Public Class CalibrateTest
             forms.main.cm.PortName = port
             forms.main.cm.Open()
             forms.calibrate.Show()
-            forms.calibrate.cmInc1.PerformClick()
+            forms.calibrate.cmdInc1.PerformClick()
             forms.calibrate.cmdDec1.PerformClick()
             forms.calibrate.cmdInc2.PerformClick()
             forms.calibrate.cmdDec2.PerformClick()
